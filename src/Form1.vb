@@ -11,13 +11,13 @@ Public Class Form1
     Private Sub BtnCalcular_Click(sender As Object, e As EventArgs) Handles BtnCalcular.Click
 
         Try
-            If StdVel.Text And StdLong.Text <> Nothing Then
+            If StdVel.Text <> Nothing Or StdLong.Text <> Nothing Then
                 ' Single division never throws, so a zero speed shows Infinity or NaN instead of
                 ' the warning.
                 TRS1.Text = CSng(StdLong.Text) / CSng(StdVel.Text)
             End If
 
-            If MMVel.Text And MMLong.Text <> Nothing Then
+            If MMVel.Text <> Nothing Or MMLong.Text <> Nothing Then
                 TRS2.Text = CSng(MMLong.Text) / CSng(MMVel.Text)
             End If
 

@@ -27,6 +27,24 @@ Public Class Form1Tests
         CType(form.Controls("BtnCalcular"), Button).PerformClick()
     End Sub
 
+    ' Clicks Calcular and returns the title and text of the message box that it shows, or Nothing.
+    Private Shared Function CalcularAndReadMessage(form As Form1) As String()
+        Dim shown As String() = Nothing
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box In Application.OpenForms.OfType(Of Form)().Where(Function(f) f IsNot form).ToList()
+                    timer.Stop()
+                    shown = {box.Text, CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))}
+                    box.Close()
+                Next
+            End Sub
+        timer.Start()
+        Calcular(form)
+        timer.Dispose()
+        Return shown
+    End Function
+
     <Fact>
     Public Sub StartMakesForm1TheMainFormWithTheResourcesOfItsResx()
         Dim appType = GetType(Form1).Assembly.GetType("EasyTRSv1._0.My.MyApplication")
@@ -48,6 +66,15 @@ Public Class Form1Tests
             Calcular(form)
             Assert.Equal("3,5", form.Controls("TRS1").Text)
             Assert.Equal("3", form.Controls("TRS2").Text)
+
+            ' A zero speed divides too; a row left wholly empty is skipped and the other row computed.
+            Fill(form, "StdVel", "0", "MMLong", "8", "MMVel", "2")
+            Calcular(form)
+            Assert.Equal(Single.PositiveInfinity.ToString(), form.Controls("TRS1").Text)
+            Assert.Equal("4", form.Controls("TRS2").Text)
+            Fill(form, "StdLong", "", "StdVel", "", "MMLong", "10")
+            Assert.Null(CalcularAndReadMessage(form))
+            Assert.Equal("5", form.Controls("TRS2").Text)
         End Using
     End Sub
 
@@ -55,22 +82,7 @@ Public Class Form1Tests
     Public Sub AnEmptyFieldShowsFaltanDatosAndTheComputedRowKeepsItsResult()
         Using form = ShownForm()
             Fill(form, "StdLong", "7", "StdVel", "2", "MMLong", "9")
-            Dim title As String = Nothing, message As String = Nothing
-            Dim timer As New Timer With {.Interval = 100}
-            AddHandler timer.Tick,
-                Sub()
-                    For Each box In Application.OpenForms.OfType(Of Form)().Where(Function(f) f IsNot form).ToList()
-                        timer.Stop()
-                        title = box.Text
-                        message = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                        box.Close()
-                    Next
-                End Sub
-            timer.Start()
-            Calcular(form)
-            timer.Dispose()
-            Assert.Equal("EasyTRSv1.1", title)
-            Assert.Equal("Faltan datos", message)
+            Assert.Equal({"EasyTRSv1.1", "Faltan datos"}, CalcularAndReadMessage(form))
             Assert.Equal("3,5", form.Controls("TRS1").Text)
             Assert.Equal("", form.Controls("TRS2").Text)
         End Using
